@@ -1,0 +1,97 @@
+Imports System.Data.OleDb
+
+Module Module1
+    Public AccessConnectionString As String = "PROVIDER = Microsoft.jet.OLEDB.4.0;Data Source =" & System.AppDomain.CurrentDomain.BaseDirectory & "\Note_Taking.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+
+    Public Sub upperCase(ByVal txtbox As TextBox)
+        On Error Resume Next
+        Dim intstart As Integer = txtbox.SelectionStart
+        Dim intlen As Integer = txtbox.SelectionLength
+        txtbox.Text = StrConv(txtbox.Text, VbStrConv.Uppercase)
+        txtbox.SelectionStart = intstart
+        txtbox.SelectionLength = intlen
+    End Sub
+
+    Public Sub boldCaseListview(ByVal list As ListView)
+        For Each objItem As ListViewItem In list.Items
+            objItem.UseItemStyleForSubItems = False
+            objItem.SubItems(0).Font = New Font(list.Font, FontStyle.Bold)
+        Next
+    End Sub
+    Public Sub StrikeOutCaseListview(ByVal list As ListView)
+        For Each objItem As ListViewItem In list.Items
+            objItem.UseItemStyleForSubItems = False
+            objItem.SubItems(0).Font = New Font(list.Font, FontStyle.Bold)
+            objItem.SubItems(1).Font = New Font(list.Font, FontStyle.Strikeout)
+            objItem.SubItems(2).Font = New Font(list.Font, FontStyle.Strikeout)
+            objItem.SubItems(3).Font = New Font(list.Font, FontStyle.Strikeout)
+        Next
+    End Sub
+
+    Public Function hashPassword(ByVal login As String, ByVal pass As String) As String
+        ' Declare and initialize the Simple3Des type.
+        Dim simpleAlg As New Simple3Des(pass)
+        Dim returnPassword As String
+
+        ' Encrypt the data.
+        returnPassword = simpleAlg.EncryptData(login)
+        Return returnPassword
+    End Function
+
+    Public Function userExist(ByVal userName As String) As Boolean
+        Dim currentUser As Boolean
+        Dim DataSet As New DataSet
+        Dim DataAdaptor As OleDb.OleDbDataAdapter
+        Dim Sql As String
+        Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection()
+
+        connection.ConnectionString = AccessConnectionString
+        currentUser = True
+        Sql = " SELECT * FROM TAB_Users WHERE Login = ? "
+
+connectbuffer:
+        connection.Open()
+        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+        DataAdaptor.SelectCommand.Parameters.AddWithValue("@Login", Trim(userName))
+        DataAdaptor.Fill(DataSet)
+        connection.Close()
+        If DataSet.Tables(0).Rows.Count <> 0 Then
+            DataSet = Nothing
+            DataAdaptor = Nothing
+            connection = Nothing
+            currentUser = False
+            Return currentUser
+        Else
+            DataSet = Nothing
+            DataAdaptor = Nothing
+            connection = Nothing
+            Return currentUser
+        End If
+    End Function
+
+    Public Function getCurrentUser(ByVal USAN As Integer) As String
+        Dim photo As String
+        Dim DataSet As New DataSet
+        Dim DataAdaptor As OleDb.OleDbDataAdapter
+        Dim Sql As String
+        Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection()
+
+        connection.ConnectionString = AccessConnectionString
+
+        Sql = " SELECT First_Name, Last_Name FROM Tab_USERS Where USAN = ?"
+
+connectbuffer:
+        connection.Open()
+        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+        DataAdaptor.SelectCommand.Parameters.AddWithValue("@USAN", USAN)
+        DataAdaptor.Fill(DataSet)
+        connection.Close()
+
+        photo = DataSet.Tables(0).Rows(0).Item(0).ToString & " " & DataSet.Tables(0).Rows(0).Item(1).ToString
+        DataSet = Nothing
+        DataAdaptor = Nothing
+        connection = Nothing
+        Return photo
+    End Function
+
+End Module
