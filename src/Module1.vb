@@ -94,4 +94,30 @@ connectbuffer:
         Return photo
     End Function
 
+    'Check the Password of the user's account: the stored Pass is the hash of the Login made with it.
+    Public Function passwordMatch(ByVal USAN As Integer, ByVal pass As String) As Boolean
+        Dim match As Boolean
+        Dim DataSet As New DataSet
+        Dim DataAdaptor As OleDb.OleDbDataAdapter
+        Dim Sql As String
+        Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection()
+
+        connection.ConnectionString = AccessConnectionString
+
+        Sql = " SELECT Login, Pass FROM TAB_Users WHERE USAN = ?"
+
+        connection.Open()
+        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+        DataAdaptor.SelectCommand.Parameters.AddWithValue("@USAN", USAN)
+        DataAdaptor.Fill(DataSet)
+        connection.Close()
+
+        match = DataSet.Tables(0).Rows.Count <> 0 AndAlso
+            DataSet.Tables(0).Rows(0).Item(1).ToString = hashPassword(DataSet.Tables(0).Rows(0).Item(0).ToString, pass)
+        DataSet = Nothing
+        DataAdaptor = Nothing
+        connection = Nothing
+        Return match
+    End Function
+
 End Module
