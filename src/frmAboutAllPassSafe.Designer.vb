@@ -49,6 +49,7 @@ Partial Class frmAboutAllPassSafe
         '
         Me.txtInstructions.Multiline = True
         Me.txtInstructions.ReadOnly = True
+        Me.txtInstructions.TabStop = False
         Me.txtInstructions.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtInstructions.Location = New System.Drawing.Point(15, 75)
         Me.txtInstructions.Name = "txtInstructions"
