@@ -51,10 +51,13 @@ Module Module1
 
 connectbuffer:
         connection.Open()
-        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
-        DataAdaptor.SelectCommand.Parameters.AddWithValue("@Login", Trim(userName))
-        DataAdaptor.Fill(DataSet)
-        connection.Close()
+        Try
+            DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+            DataAdaptor.SelectCommand.Parameters.AddWithValue("@Login", Trim(userName))
+            DataAdaptor.Fill(DataSet)
+        Finally
+            connection.Close()
+        End Try
         If DataSet.Tables(0).Rows.Count <> 0 Then
             DataSet = Nothing
             DataAdaptor = Nothing
@@ -82,10 +85,13 @@ connectbuffer:
 
 connectbuffer:
         connection.Open()
-        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
-        DataAdaptor.SelectCommand.Parameters.AddWithValue("@USAN", USAN)
-        DataAdaptor.Fill(DataSet)
-        connection.Close()
+        Try
+            DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+            DataAdaptor.SelectCommand.Parameters.AddWithValue("@USAN", USAN)
+            DataAdaptor.Fill(DataSet)
+        Finally
+            connection.Close()
+        End Try
 
         photo = DataSet.Tables(0).Rows(0).Item(0).ToString & " " & DataSet.Tables(0).Rows(0).Item(1).ToString
         DataSet = Nothing
@@ -107,10 +113,13 @@ connectbuffer:
         Sql = " SELECT Login, Pass FROM TAB_Users WHERE USAN = ?"
 
         connection.Open()
-        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
-        DataAdaptor.SelectCommand.Parameters.AddWithValue("@USAN", USAN)
-        DataAdaptor.Fill(DataSet)
-        connection.Close()
+        Try
+            DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+            DataAdaptor.SelectCommand.Parameters.AddWithValue("@USAN", USAN)
+            DataAdaptor.Fill(DataSet)
+        Finally
+            connection.Close()
+        End Try
 
         match = DataSet.Tables(0).Rows.Count <> 0 AndAlso
             DataSet.Tables(0).Rows(0).Item(1).ToString = hashPassword(DataSet.Tables(0).Rows(0).Item(0).ToString, pass)

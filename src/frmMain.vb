@@ -299,6 +299,7 @@ Public Class frmMain
         'Enabled menu
         ChangeToolStripMenuItem.Enabled = True
         RemoveToolStripMenuItem.Enabled = True
+        ViewToolStripMenuItem.Enabled = True
         tabInformation2.Enabled = False
         tabInformation2.SelectedIndex = 0
         tabWelcome.Enabled = False
@@ -554,7 +555,7 @@ Public Class frmMain
             txtEditSite.Text = data.Tables(0).Rows(i).Item(1).ToString
 
             'Keep eye full of Rdbyes to modify data and put the same information.
-            If data.Tables(0).Rows(i).Item(1).ToString <> "" Then
+            If data.Tables(0).Rows(i).Item(4).ToString = "" Then
 
                 rdbNo.Checked = True
 

@@ -12,10 +12,13 @@ Public Class frmView
         Sql = " SELECT * FROM Tab_Notes_Header WHERE NSAN = ?"
 
         connection.Open()
-        DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
-        DataAdaptor.SelectCommand.Parameters.AddWithValue("@NSAN", intNSAN)
-        DataAdaptor.Fill(DataSet)
-        connection.Close()
+        Try
+            DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
+            DataAdaptor.SelectCommand.Parameters.AddWithValue("@NSAN", intNSAN)
+            DataAdaptor.Fill(DataSet)
+        Finally
+            connection.Close()
+        End Try
         For x As Integer = 0 To DataSet.Tables(0).Rows.Count - 1
             lblDateOfNote.Text = Format(CDate(DataSet.Tables(0).Rows(x).Item(2).ToString), "MM/dd/yyyy hh:mm:ss tt")
             txtType.Text = DataSet.Tables(0).Rows(x).Item(3).ToString
