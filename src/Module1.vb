@@ -73,7 +73,7 @@ connectbuffer:
     End Function
 
     Public Function getCurrentUser(ByVal USAN As Integer) As String
-        Dim photo As String
+        Dim fullName As String
         Dim DataSet As New DataSet
         Dim DataAdaptor As OleDb.OleDbDataAdapter
         Dim Sql As String
@@ -93,11 +93,11 @@ connectbuffer:
             connection.Close()
         End Try
 
-        photo = DataSet.Tables(0).Rows(0).Item(0).ToString & " " & DataSet.Tables(0).Rows(0).Item(1).ToString
+        fullName = DataSet.Tables(0).Rows(0).Item(0).ToString & " " & DataSet.Tables(0).Rows(0).Item(1).ToString
         DataSet = Nothing
         DataAdaptor = Nothing
         connection = Nothing
-        Return photo
+        Return fullName
     End Function
 
     'Check the Password of the user's account: the stored Pass is the hash of the Login made with it.
