@@ -38,15 +38,15 @@ Module Module1
         Return returnPassword
     End Function
 
-    Public Function userExist(ByVal userName As String) As Boolean
-        Dim currentUser As Boolean
+    Public Function loginAvailable(ByVal userName As String) As Boolean
+        Dim available As Boolean
         Dim DataSet As New DataSet
         Dim DataAdaptor As OleDb.OleDbDataAdapter
         Dim Sql As String
         Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection()
 
         connection.ConnectionString = AccessConnectionString
-        currentUser = True
+        available = True
         Sql = " SELECT * FROM TAB_Users WHERE Login = ? "
 
 connectbuffer:
@@ -62,13 +62,13 @@ connectbuffer:
             DataSet = Nothing
             DataAdaptor = Nothing
             connection = Nothing
-            currentUser = False
-            Return currentUser
+            available = False
+            Return available
         Else
             DataSet = Nothing
             DataAdaptor = Nothing
             connection = Nothing
-            Return currentUser
+            Return available
         End If
     End Function
 

@@ -23,8 +23,7 @@ Public Class frmRegister
             Exit Sub
         End If
 
-        'userExist returns False when the Login is already taken.
-        If userExist(txtLogin.Text) = False Then
+        If loginAvailable(txtLogin.Text) = False Then
             MsgBox("This Login already exists, please choose another.", MsgBoxStyle.OkOnly, "New Account - Registration")
             Exit Sub
         End If

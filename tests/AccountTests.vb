@@ -4,7 +4,7 @@ Public Class AccountTests
     <Fact>
     Public Sub RegisterSavesTheAccountWithUpperCaseNames()
         Register("ana", "lopez", "ana", "secret")
-        Assert.False(userExist("ana"))
+        Assert.False(loginAvailable("ana"))
         Assert.Equal("ANA LOPEZ", getCurrentUser(1))
     End Sub
 
@@ -65,7 +65,7 @@ Public Class AccountTests
         frmMain.NewAccountRegistrationToolStripMenuItem.PerformClick()
         Assert.Equal(2, Messages.Count)
         Assert.Equal("ANA LOPEZ", getCurrentUser(1))
-        Assert.True(userExist("new"))
+        Assert.True(loginAvailable("new"))
     End Sub
 
     <Fact>
