@@ -49,7 +49,6 @@ Module Module1
         available = True
         Sql = " SELECT * FROM TAB_Users WHERE Login = ? "
 
-connectbuffer:
         connection.Open()
         Try
             DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)
@@ -83,7 +82,6 @@ connectbuffer:
 
         Sql = " SELECT First_Name, Last_Name FROM Tab_USERS Where USAN = ?"
 
-connectbuffer:
         connection.Open()
         Try
             DataAdaptor = New OleDb.OleDbDataAdapter(Sql, connection)

@@ -42,7 +42,6 @@ Public Class frmMain
             Dim adapter As OleDbDataAdapter
             Dim command As String
             Dim Conexion As New OleDbConnection
-            Dim SearchExpression As String = ""
 
             'Create connection with database.
             Conexion.ConnectionString = AccessConnectionString
@@ -145,7 +144,6 @@ Public Class frmMain
             Dim adapter As OleDbDataAdapter
             Dim command As String
             Dim Conexion As New OleDbConnection
-            Dim SearchExpression As String = ""
 
             'Create connection with database.
             Conexion.ConnectionString = AccessConnectionString
@@ -488,9 +486,6 @@ Public Class frmMain
         'Create connection with database
         Conexion.ConnectionString = AccessConnectionString
 
-        'Declare the array for populate Listview
-        Dim row(3) As String
-
         'Create Query to Search information in database
         command = (" SELECT * FROM Tab_Notes_Header WHERE NSAN = " & intNSAN)
 
@@ -528,9 +523,6 @@ Public Class frmMain
 
         'Create connection with database
         Conexion.ConnectionString = AccessConnectionString
-
-        'Declare the array for populate Listview
-        Dim row(3) As String
 
         'Create Query to Search information in database
         command = (" SELECT * FROM Tab_Notes_Header WHERE NSAN = " & intNSAN)

@@ -7,7 +7,6 @@ Public Class frmView
         Dim Sql As String
         Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection()
         connection.ConnectionString = AccessConnectionString
-        Dim ListArray(3) As String
 
         Sql = " SELECT * FROM Tab_Notes_Header WHERE NSAN = ?"
 
